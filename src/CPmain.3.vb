@@ -68,7 +68,7 @@ Partial Public Class CPmain
     ''' <summary>
     ''' Runs the first calculation and draw so the window shows results before any input is edited.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tex = Label181.Text
         dc(tex)
         ' The title is assigned after the dc call, so it takes tex as it stands once that call
@@ -98,6 +98,14 @@ Partial Public Class CPmain
         ' Refresh repaints at once rather than waiting for the next paint cycle, so the diagram
         ' keeps pace with typing.
         P_Dib.Refresh()
+    End Sub
+
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub AcercaDeCalcútilesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AcercaDeCalcútilesToolStripMenuItem.Click
+        CPabout.Show()
     End Sub
 
 End Class

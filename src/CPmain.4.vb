@@ -306,11 +306,57 @@ Partial Public Class CPmain
     TextBox41.TextChanged, TextBox42.TextChanged, ComboBox21.TextChanged, ComboBox22.TextChanged, _
     ComboBox23.TextChanged, ComboBox24.TextChanged, TextBox43.TextChanged, TextBox44.TextChanged, _
     ComboBox25.TextChanged, ComboBox26.TextChanged, TextBox45.TextChanged, TextBox46.TextChanged, _
-    TextBox47.TextChanged, ComboBox27.TextChanged, TextBox49.TextChanged
+    TextBox47.TextChanged, ComboBox27.TextChanged, TextBox49.TextChanged, _
+    TextBox17.TextChanged, TextBox18.TextChanged, TextBox19.TextChanged, TextBox26.TextChanged, _
+    TextBox27.TextChanged, TextBox28.TextChanged, TextBox29.TextChanged, TextBox30.TextChanged, _
+    TextBox31.TextChanged, TextBox32.TextChanged, TextBox33.TextChanged, TextBox34.TextChanged, _
+    ComboBox7.TextChanged, ComboBox8.TextChanged, ComboBox9.TextChanged, ComboBox10.TextChanged, _
+    ComboBox13.TextChanged, ComboBox14.TextChanged
 
 
         C_Calcula()
 
+    End Sub
+
+    ''' <summary>
+    ''' Each "Calcular" button opens the Cuantías tab with its "Devolver valor" and "Cancelar"
+    ''' buttons and the ratio they return. Label74 covers the Punzonamiento tab until the return.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Cuant_Abre(Button1, Button6, Label71)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Cuant_Abre(Button5, Button7, Label72)
+    End Sub
+
+    Private Sub Cuant_Abre(ByVal devolver As Button, ByVal cancelar As Button, ByVal valor As Label)
+        TabControl1.SelectedTab = TabPage2
+        devolver.Visible = True
+        cancelar.Visible = True
+        valor.Visible = True
+        Label74.BringToFront()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+        P_tb08.Text = Label71.Text
+        Cuant_Vuelve(sender, e)
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
+        TextBox7.Text = Label72.Text
+        Cuant_Vuelve(sender, e)
+    End Sub
+
+    Private Sub Cuant_Vuelve(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click, Button7.Click
+        Button1.Visible = False
+        Button5.Visible = False
+        Button6.Visible = False
+        Button7.Visible = False
+        Label71.Visible = False
+        Label72.Visible = False
+        Label74.SendToBack()
+        TabControl1.SelectedTab = TabPage1
     End Sub
 
 End Class

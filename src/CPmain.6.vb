@@ -261,4 +261,13 @@ Partial Public Class CPmain
         toy = m.Y
     End Sub
 
+    ''' <summary>
+    ''' On release, the figure's origin moves by the drag since P_Dib_MouseDown.
+    ''' </summary>
+    Private Sub P_Dib_MouseUp(ByVal sender As Object, ByVal m As System.Windows.Forms.MouseEventArgs) Handles P_Dib.MouseUp
+        ox = ox + m.X - tox
+        oy = oy + m.Y - toy
+        P_Dib.Refresh()
+    End Sub
+
 End Class
