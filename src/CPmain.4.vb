@@ -211,7 +211,7 @@ Partial Public Class CPmain
         If cotThetaE < 0.5 Then cotThetaE = 0.5
         If cotThetaE > 2 Then cotThetaE = 2
         Label130.Text = cotThetaE
-        thetaE = Atan(cotThetaE) * 180 / pi
+        thetaE = Atan(1 / cotThetaE) * 180 / pi
         Label132.Text = thetaE
 
         ' theta is in degrees. The clamp keeps it effectively between about 26.6° (cot 2) and

@@ -247,6 +247,7 @@ Partial Public Class CPmain
             End If
             g.DrawLine(cor, gx, gy, gxt, gyt)
         Next i
+        cor.Dispose()
 
     End Sub
 
