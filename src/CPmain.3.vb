@@ -76,9 +76,6 @@ Partial Public Class CPmain
         Me.Text = tex
         ' Show is non-modal, so the about window stays open while loading continues.
         CPabout.Show()
-        Dim B As Drawing.Graphics
-        B = P_Dib.CreateGraphics()
-        B.Dispose()
         ' The Paint handler is attached before the first Refresh so that the initial repaint goes
         ' through P_Dib_Paint.
         AddHandler P_Dib.Paint, AddressOf P_Dib_Paint

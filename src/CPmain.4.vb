@@ -30,7 +30,7 @@ Partial Public Class CPmain
             porcU1 = 100
         End If
         If porcU1 < 0 Then porcU1 = 0
-        pos = nval(p_cb4.SelectedIndex)         'posición (0 y 1 interior, 2 borde, 3 esquina)
+        pos = p_cb4.SelectedIndex         'posición (0 y 1 interior, 2 borde, 3 esquina)
         b = nval(P_tb06.Text)
         If b < 0 Then b = 0
         h = nval(P_tb07.Text)
@@ -38,7 +38,6 @@ Partial Public Class CPmain
         cuantia = nval(P_tb08.Text)
         fsd = nval(P_tb10.Text)
         fsdMax = nval(Label190.Text)
-        diamTrans_Read:
         Dim diamTrans = nval(ComboBox1.Text)
         nRamas = nval(TextBox2.Text)
         s = nval(TextBox3.Text)
@@ -123,7 +122,7 @@ Partial Public Class CPmain
             Label176.Text = "        u0 = 2h + 2b ="
         ElseIf pos = 2 Then
             Label36.Text = "          u1 = [(π * 2 * d) + b' + h] ="
-            u1 = Val(pi * 2 * d + bLim + h)
+            u1 = pi * 2 * d + bLim + h
             beta = 1.4
             ladoH1 = 6 * d + h
             ladoB1 = 3 * d + b
@@ -139,7 +138,7 @@ Partial Public Class CPmain
             End If
         Else
             Label36.Text = "u1 = 0.5 * [(π * 2 * d) + b' + h'] ="
-            u1 = Val(0.5 * (pi * 2 * d + bLim + hLim))
+            u1 = 0.5 * (pi * 2 * d + bLim + hLim)
             beta = 1.5
             ladoH1 = 3 * d + h
             ladoB1 = 3 * d + b

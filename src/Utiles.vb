@@ -4,7 +4,7 @@ Module Utiles
     Public tex As String
 
     ''' <summary>
-    ''' The number in a box's or combo's text (or an index). A decimal comma is read as a point;
+    ''' The number in a box's or combo's text. A decimal comma is read as a point;
     ''' empty or half-typed text gives 0.
     ''' </summary>
     Public Function nval(ByVal x As Object) As Double
